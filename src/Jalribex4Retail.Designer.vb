@@ -1,3 +1,4 @@
+Namespace Jalribex4
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Jalribex4Retail
     Inherits DevExpress.XtraReports.UI.XtraReport
@@ -1218,3 +1219,4 @@ Partial Class Jalribex4Retail
     Friend WithEvents cellTotCGST As DevExpress.XtraReports.UI.XRTableCell
 
 End Class
+End Namespace

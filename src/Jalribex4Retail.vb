@@ -1,5 +1,6 @@
 Imports Fennoren
 Imports DevExpress.XtraReports.UI
+Namespace Jalribex4
 ''' <summary>
 ''' Bands, tables and cells are all built in the designer half.
 ''' </summary>
@@ -14,3 +15,4 @@ Public Class Jalribex4Retail
     End Sub
 
 End Class
+End Namespace
