@@ -335,7 +335,7 @@ Public Class IxraVo
             End If
             ErrorCheck = "24"
             If Not (Nd_store.Attributes("Address3") Is Nothing OrElse Trim(Nd_store.Attributes("Address3").Value) = "") Then
-                BillReport.LblAddress1.Text += StrConv(Nd_store.Attributes("Address3").Value, VbStrConv.ProperCase)
+                BillReport.LblAddress1.Text += StrConv(Nd_store.Attributes("Address3").Value, VbStrConv.ProperCase) & ", "
             End If
             ErrorCheck = "25"
             If Not (Nd_store.Attributes("CityName") Is Nothing OrElse Trim(Nd_store.Attributes("CityName").Value) = "") Then

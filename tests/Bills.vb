@@ -36,13 +36,13 @@ Public Class Bills
         End Try
     End Sub
 
-    ''' <summary>CreatePrint for bill AB/number of 2026-12-01 at the store, within a request.</summary>
-    Public Shared Function Print(ByVal Number As Integer, Optional ByVal Store As Integer = 901) As Jalribex4.Jalribex4Retail
+    ''' <summary>CreatePrint for the bill of 2026-12-01 at the store, within a request.</summary>
+    Public Shared Function Print(ByVal Number As Integer, Optional ByVal Store As Integer = 901, Optional ByVal Series As String = "AB") As Jalribex4.Jalribex4Retail
         HttpContext.Current = New HttpContext(New SimpleWorkerRequest("", "", TextWriter.Null))
         Dim Bill As IBillPrint = New IxraVo
         Bill.StoreCode = Store
         Bill.TransactionDate = New DateTime(2026, 12, 1)
-        Bill.TransactionSeries = "AB"
+        Bill.TransactionSeries = Series
         Bill.TransactionNumber = Number
         Return Bill.CreatePrint
     End Function

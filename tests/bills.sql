@@ -42,3 +42,8 @@ INSERT INTO BillPayment VALUES
     (901, '2026-12-01', 'AB', 7, 1, 'Cash', 'Tender', 500),
     (901, '2026-12-01', 'AB', 7, 2, 'Card', 'Visa', 300.5),
     (901, '2026-12-01', 'AB', 7, 3, 'Voucher', 'Gift', 199.5);
+
+-- A series with a quote, for the NumberSeries filter.
+INSERT INTO Bill (StoreCode, BillDate, BillSeries, BillNumber, TaxType, BillAmount) VALUES (901, '2026-12-01', 'O''K', 1, 1, 100);
+INSERT INTO BillLine (StoreCode, BillDate, BillSeries, BillNumber, SNo, ProductName, Quantity, MRP, GrossAmount, TransactionAmount)
+    VALUES (901, '2026-12-01', 'O''K', 1, 1, 'tee', 1, 100, 100, 100);
