@@ -5,7 +5,7 @@
 Public Class Bills
     Inherits MarshalByRefObject
 
-    Public Shared ReadOnly WebRoot As String = Path.Combine(Path.GetTempPath(), "fennoren-tests-" & Process.GetCurrentProcess.Id)
+    Private Shared ReadOnly WebRoot As String = Path.Combine(Path.GetTempPath(), "fennoren-tests-" & Process.GetCurrentProcess.Id)
     Private Shared ReadOnly Host As New Lazy(Of Bills)(AddressOf CreateHost)
 
     ''' <summary>Loads bills.sql and starts the hosted domain.</summary>
