@@ -187,7 +187,8 @@ Public Class IxraVo
             ErrorCheck = "7"
             Dim xmlStoreDetailResult As String
             Dim xmlStoreDetailDoc As XmlDocument
-            ' Store details are fetched only for a non-zero store code.
+            ' Store details are fetched only for a non-zero store code; for store code zero the
+            ' store labels keep the layout's own text.
             If StoreCode <> 0 Then
                 xmlStoreDetailResult = Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", StoreCode)
                 If xmlStoreDetailResult.Contains("<StoreDetails>") Then
@@ -211,7 +212,7 @@ Public Class IxraVo
             ErrorCheck = "9"
             ''Customer result
             Dim xmlCustCode As String
-            Nd_store = xmlStoreDetailDoc.DocumentElement.SelectSingleNode("//StoreDetails/Store")
+            If xmlStoreDetailDoc IsNot Nothing Then Nd_store = xmlStoreDetailDoc.DocumentElement.SelectSingleNode("//StoreDetails/Store")
             ErrorCheck = "10"
             Nd_billHeaderYes = xmlBillHeaderFooterandInfoDoc.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
             Dim Taxtype As Integer = CInt(Nd_billHeaderYes.Attributes("TaxType").Value)
@@ -315,48 +316,49 @@ Public Class IxraVo
             Dim NumberSeries As New NumberSeries("SeriesName = '" & Replace(Print_TransactionSeries, "'", "''") & "'", Con)
             ErrorCheck = "20"
             ''Label part starts here
-
-            If Not (Nd_store.Attributes("StoreBrandName") Is Nothing OrElse Trim(Nd_store.Attributes("StoreBrandName").Value) = "") Then
-                BillReport.lblStoreBrandName.Text = Nd_store.Attributes("StoreBrandName").Value
-            Else
-                BillReport.lblStoreBrandName.Text = Nd_store.Attributes("StoreName").Value
-            End If
-            ErrorCheck = "21"
-            ErrorCheck = "22"
-            ' Address1 assigns the label text and the following fields append to it, so this check
-            ' must stay first. When Address1 is empty, the label starts with whatever the layout
-            ' held.
-            If Not (Nd_store.Attributes("Address1") Is Nothing OrElse Trim(Nd_store.Attributes("Address1").Value) = "") Then
-                BillReport.LblAddress1.Text = StrConv(Nd_store.Attributes("Address1").Value, VbStrConv.ProperCase) & ", "
-            End If
-            ErrorCheck = "23"
-            If Not (Nd_store.Attributes("Address2") Is Nothing OrElse Trim(Nd_store.Attributes("Address2").Value) = "") Then
-                BillReport.LblAddress1.Text += StrConv(Nd_store.Attributes("Address2").Value, VbStrConv.ProperCase) & ", "
-            End If
-            ErrorCheck = "24"
-            If Not (Nd_store.Attributes("Address3") Is Nothing OrElse Trim(Nd_store.Attributes("Address3").Value) = "") Then
-                BillReport.LblAddress1.Text += StrConv(Nd_store.Attributes("Address3").Value, VbStrConv.ProperCase) & ", "
-            End If
-            ErrorCheck = "25"
-            If Not (Nd_store.Attributes("CityName") Is Nothing OrElse Trim(Nd_store.Attributes("CityName").Value) = "") Then
-                BillReport.LblAddress1.Text += StrConv(Nd_store.Attributes("CityName").Value, VbStrConv.ProperCase)
-            End If
-            ErrorCheck = "26"
-            If Not (Nd_store.Attributes("Pincode") Is Nothing OrElse Trim(Nd_store.Attributes("Pincode").Value) = "") Then
-                BillReport.LblAddress1.Text += " - " & Nd_store.Attributes("Pincode").Value
-            End If
-            ErrorCheck = "27"
-            If Not (Nd_store.Attributes("LandLine") Is Nothing OrElse Trim(Nd_store.Attributes("LandLine").Value) = "") Then
-                BillReport.LblAddress1.Text += ", Phone : " & Nd_store.Attributes("LandLine").Value
-            End If
-            ErrorCheck = "28"
-            If Not (Nd_store.Attributes("GSTNumber") Is Nothing OrElse Trim(Nd_store.Attributes("GSTNumber").Value) = "") Then
-                BillReport.LblTinVal.Text = Nd_store.Attributes("GSTNumber").Value
-            End If
-            ErrorCheck = "29"
-            ErrorCheck = "30"
-            If Not (Nd_store.Attributes("DLNumber") Is Nothing OrElse Trim(Nd_store.Attributes("DLNumber").Value) = "") Then
-                BillReport.LblPMC.Text = Nd_store.Attributes("DLNumber").Value
+            If Nd_store IsNot Nothing Then
+                If Not (Nd_store.Attributes("StoreBrandName") Is Nothing OrElse Trim(Nd_store.Attributes("StoreBrandName").Value) = "") Then
+                    BillReport.lblStoreBrandName.Text = Nd_store.Attributes("StoreBrandName").Value
+                Else
+                    BillReport.lblStoreBrandName.Text = Nd_store.Attributes("StoreName").Value
+                End If
+                ErrorCheck = "21"
+                ErrorCheck = "22"
+                ' Address1 assigns the label text and the following fields append to it, so this check
+                ' must stay first. When Address1 is empty, the label starts with whatever the layout
+                ' held.
+                If Not (Nd_store.Attributes("Address1") Is Nothing OrElse Trim(Nd_store.Attributes("Address1").Value) = "") Then
+                    BillReport.LblAddress1.Text = StrConv(Nd_store.Attributes("Address1").Value, VbStrConv.ProperCase) & ", "
+                End If
+                ErrorCheck = "23"
+                If Not (Nd_store.Attributes("Address2") Is Nothing OrElse Trim(Nd_store.Attributes("Address2").Value) = "") Then
+                    BillReport.LblAddress1.Text += StrConv(Nd_store.Attributes("Address2").Value, VbStrConv.ProperCase) & ", "
+                End If
+                ErrorCheck = "24"
+                If Not (Nd_store.Attributes("Address3") Is Nothing OrElse Trim(Nd_store.Attributes("Address3").Value) = "") Then
+                    BillReport.LblAddress1.Text += StrConv(Nd_store.Attributes("Address3").Value, VbStrConv.ProperCase) & ", "
+                End If
+                ErrorCheck = "25"
+                If Not (Nd_store.Attributes("CityName") Is Nothing OrElse Trim(Nd_store.Attributes("CityName").Value) = "") Then
+                    BillReport.LblAddress1.Text += StrConv(Nd_store.Attributes("CityName").Value, VbStrConv.ProperCase)
+                End If
+                ErrorCheck = "26"
+                If Not (Nd_store.Attributes("Pincode") Is Nothing OrElse Trim(Nd_store.Attributes("Pincode").Value) = "") Then
+                    BillReport.LblAddress1.Text += " - " & Nd_store.Attributes("Pincode").Value
+                End If
+                ErrorCheck = "27"
+                If Not (Nd_store.Attributes("LandLine") Is Nothing OrElse Trim(Nd_store.Attributes("LandLine").Value) = "") Then
+                    BillReport.LblAddress1.Text += ", Phone : " & Nd_store.Attributes("LandLine").Value
+                End If
+                ErrorCheck = "28"
+                If Not (Nd_store.Attributes("GSTNumber") Is Nothing OrElse Trim(Nd_store.Attributes("GSTNumber").Value) = "") Then
+                    BillReport.LblTinVal.Text = Nd_store.Attributes("GSTNumber").Value
+                End If
+                ErrorCheck = "29"
+                ErrorCheck = "30"
+                If Not (Nd_store.Attributes("DLNumber") Is Nothing OrElse Trim(Nd_store.Attributes("DLNumber").Value) = "") Then
+                    BillReport.LblPMC.Text = Nd_store.Attributes("DLNumber").Value
+                End If
             End If
             ''Label part ends here
             ErrorCheck = "31"

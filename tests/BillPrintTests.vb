@@ -97,6 +97,9 @@ Public Class BillPrintTests
                    Assert.Equal("DL-42", Report.LblPMC.Text)
                    Report = Print(1, Store:=902)
                    Assert.Equal({"FENNOREN OUTLET", "Station Road, Mysuru"}, {Report.lblStoreBrandName.Text, Report.LblAddress1.Text})
+                   ' Store code zero looks up no store details: its labels keep the layout's text.
+                   Report = Print(1, Store:=0)
+                   Assert.Equal({"(0)AB1", "", ""}, {Report.cellInvoiceNo.Text, Report.lblStoreBrandName.Text, Report.LblAddress1.Text})
                End Sub)
     End Sub
 

@@ -1,11 +1,12 @@
--- The tests' bills, all on 2026-12-01, series AB, at stores 901 and 902. Loaded anew by each run.
-DELETE FROM Bill WHERE StoreCode IN (901, 902);
-DELETE FROM Store WHERE StoreCode IN (901, 902);
+-- The tests' bills, all on 2026-12-01, series AB, at stores 901, 902 and 0. Loaded anew by each run.
+DELETE FROM Bill WHERE StoreCode IN (901, 902, 0);
+DELETE FROM Store WHERE StoreCode IN (901, 902, 0);
 DELETE FROM Customer WHERE CustomerCode = 1001;
 
 INSERT INTO Store VALUES
     (901, 'FENNOREN RETAIL', 'Fennoren Fresh', 'MG ROAD', 'block b', 'near park', 'BENGALURU', '560001', '080-4000',
      '29ABCDE1234F1Z5', 'DL-42'),
+    (0, 'FENNOREN HQ', NULL, 'hq road', NULL, NULL, NULL, NULL, NULL, NULL, NULL),
     (902, 'FENNOREN OUTLET', '  ', NULL, 'station road', NULL, 'mysuru', NULL, NULL, NULL, NULL);
 INSERT INTO Customer VALUES (1001, 'Asha Rao', '9800011111');
 
@@ -18,7 +19,8 @@ INSERT INTO Bill (StoreCode, BillDate, BillSeries, BillNumber, TaxType, Customer
     (901, '2026-12-01', 'AB', 5, 1, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, 900.00, NULL),
     (901, '2026-12-01', 'AB', 6, 1, 4242, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, 100.00, NULL),
     (901, '2026-12-01', 'AB', 7, 1, 0, '17:Meena', '', NULL, NULL, 7.5, NULL, NULL, NULL, 1000.00, NULL),
-    (902, '2026-12-01', 'AB', 1, 1, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, 100.00, NULL);
+    (902, '2026-12-01', 'AB', 1, 1, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, 100.00, NULL),
+    (0, '2026-12-01', 'AB', 1, 1, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, 100.00, NULL);
 
 INSERT INTO BillLine (StoreCode, BillDate, BillSeries, BillNumber, SNo, IsBilledItem, EANCode, HSNCode, ProductName,
                       Article, Size, Quantity, MRP, Discount, PDiscountAmt, GrossAmount, CSTValue, LSTValue,
@@ -35,7 +37,8 @@ INSERT INTO BillLine (StoreCode, BillDate, BillSeries, BillNumber, SNo, IsBilled
     (901, '2026-12-01', 'AB', 5, 4, true, '8900007', '6109', 'polo tee', 'P2', 'L', 1, 450, '10%', 25, 425, 0, 0, '0%', 0, 425),
     (901, '2026-12-01', 'AB', 6, 1, true, '8900003', '6109', 'tee', 'T1', 'S', 1, 100, '0%', 0, 100, 0, 0, '0%', 0, 100),
     (901, '2026-12-01', 'AB', 7, 1, true, '8900003', '6109', 'tee', 'T1', 'S', 1, 1000, '0%', 0, 1000, 0, 0, '0%', 0, 1000),
-    (902, '2026-12-01', 'AB', 1, 1, true, '8900003', '6109', 'tee', 'T1', 'S', 1, 100, '0%', 0, 100, 0, 0, '0%', 0, 100);
+    (902, '2026-12-01', 'AB', 1, 1, true, '8900003', '6109', 'tee', 'T1', 'S', 1, 100, '0%', 0, 100, 0, 0, '0%', 0, 100),
+    (0, '2026-12-01', 'AB', 1, 1, true, '8900003', '6109', 'tee', 'T1', 'S', 1, 100, '0%', 0, 100, 0, 0, '0%', 0, 100);
 
 INSERT INTO BillPayment VALUES
     (901, '2026-12-01', 'AB', 1, 1, 'Cash', 'Tender', 1200),
