@@ -27,7 +27,7 @@ Imports ReportsHelper
 Public Class IxraVo
     Implements IBillPrint
 
-#Region " Public Variables "
+#Region " Private Variables "
     Private PrintResult As String = "1"
     Private Print_StoreCode As Integer
     Private Print_TerminalNumber As Integer
@@ -156,31 +156,31 @@ Public Class IxraVo
             ' The series and number are joined with no separator, for example "AB" and 345 give
             ' "AB345".
             BNumber = Print_TransactionSeries & Print_TransactionNumber
-            Dim xmlBillHearderFooterandInfo As String
-            xmlBillHearderFooterandInfo = BillPrintHelper.GetBillCopyHeader4Print(Con, ParamTable, DataType.Print)
+            Dim xmlBillHeaderFooterandInfo As String
+            xmlBillHeaderFooterandInfo = BillPrintHelper.GetBillCopyHeader4Print(Con, ParamTable, DataType.Print)
             ErrorCheck = "4"
             Dim xmlBillHeaderFooterandInfoDoc As XmlDocument
 
             ErrorCheck = "5"
             Dim xmlBillDetail As String
             xmlBillDetail = BillPrintHelper.GetBillCopyDetail4Print(Con, ParamTable, DataType.Print)
-            Dim BillHeaderInfoDoc As XmlDocument
+            Dim xmlBillDetailDoc As XmlDocument
             ' A result without "<BillInfo>" is taken as error text from the procedure. It is
             ' raised with the procedure name, so the message shows which lookup failed.
-            If xmlBillHearderFooterandInfo.Contains("<BillInfo>") Then
+            If xmlBillHeaderFooterandInfo.Contains("<BillInfo>") Then
                 xmlBillHeaderFooterandInfoDoc = New XmlDocument
                 ' With no resolver, external DTDs and entities in the returned XML are not fetched
                 ' while loading.
                 xmlBillHeaderFooterandInfoDoc.XmlResolver = Nothing
-                xmlBillHeaderFooterandInfoDoc.LoadXml(xmlBillHearderFooterandInfo)
+                xmlBillHeaderFooterandInfoDoc.LoadXml(xmlBillHeaderFooterandInfo)
             Else
-                Throw New ApplicationException(xmlBillHearderFooterandInfo & " - ssp_BillCopyHeader4Print")
+                Throw New ApplicationException(xmlBillHeaderFooterandInfo & " - ssp_BillCopyHeader4Print")
             End If
             ErrorCheck = "6"
             If xmlBillDetail.Contains("<BillInfo>") Then
-                BillHeaderInfoDoc = New XmlDocument
-                BillHeaderInfoDoc.XmlResolver = Nothing
-                BillHeaderInfoDoc.LoadXml(xmlBillDetail)
+                xmlBillDetailDoc = New XmlDocument
+                xmlBillDetailDoc.XmlResolver = Nothing
+                xmlBillDetailDoc.LoadXml(xmlBillDetail)
             Else
                 Throw New ApplicationException(xmlBillDetail & " - ssp_BillCopyDetail4Print")
             End If
@@ -205,7 +205,7 @@ Public Class IxraVo
             Dim xmlCustomerDetailDoc As XmlDocument
             ErrorCheck = "8"
 
-            Dim Nd_billHeaderYes As XmlNode
+            Dim Nd_billHeader As XmlNode
             Dim Nd_billCustomer As XmlNode = Nothing
             Dim Nd_store As XmlNode
 
@@ -214,14 +214,14 @@ Public Class IxraVo
             Dim xmlCustCode As String
             If xmlStoreDetailDoc IsNot Nothing Then Nd_store = xmlStoreDetailDoc.DocumentElement.SelectSingleNode("//StoreDetails/Store")
             ErrorCheck = "10"
-            Nd_billHeaderYes = xmlBillHeaderFooterandInfoDoc.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
-            Dim Taxtype As Integer = CInt(Nd_billHeaderYes.Attributes("TaxType").Value)
+            Nd_billHeader = xmlBillHeaderFooterandInfoDoc.DocumentElement.SelectSingleNode("//BillInfo/BillHeader")
+            Dim Taxtype As Integer = CInt(Nd_billHeader.Attributes("TaxType").Value)
             ErrorCheck = "11"
             ' Customer details are looked up only when CustomerCode is present, not blank, and
             ' numerically non-zero. CDbl raises an error for non-numeric text, which is reported
             ' under marker "11".
-            If Not (Nd_billHeaderYes.Attributes("CustomerCode") Is Nothing OrElse Trim(Nd_billHeaderYes.Attributes("CustomerCode").Value) = "") Then
-                xmlCustCode = Nd_billHeaderYes.Attributes("CustomerCode").Value.ToString
+            If Not (Nd_billHeader.Attributes("CustomerCode") Is Nothing OrElse Trim(Nd_billHeader.Attributes("CustomerCode").Value) = "") Then
+                xmlCustCode = Nd_billHeader.Attributes("CustomerCode").Value.ToString
                 If xmlCustCode <> "" And CDbl(xmlCustCode) <> 0 And xmlCustCode IsNot Nothing Then
                     xmlCustomerDetailResult = Helper.GetResult4StoredProcedure("ssp_GetCustomerDetails4PrintOut", xmlCustCode)
                     If xmlCustomerDetailResult.Contains("<CustomerDetails>") Then
@@ -288,7 +288,7 @@ Public Class IxraVo
 
             ErrorCheck = "14"
             Dim Nd_products As XmlNodeList
-            Nd_products = BillHeaderInfoDoc.DocumentElement.SelectNodes("//BillInfo/Product")
+            Nd_products = xmlBillDetailDoc.DocumentElement.SelectNodes("//BillInfo/Product")
             Dim TAmount As Decimal
             Dim FindAmount As Decimal
             Dim FindQuantity As Integer
@@ -445,45 +445,45 @@ Public Class IxraVo
             Dim numSalesman() As String
             ' SalesManDetails is split on ":". The second part is used as the served-by name only
             ' when SalesmanName is blank. Example: "17:Name" gives "Name".
-            If Not (Nd_billHeaderYes.Attributes("SalesManDetails") Is Nothing OrElse Trim(Nd_billHeaderYes.Attributes("SalesManDetails").Value) = "") Then
-                numSalesman = Nd_billHeaderYes.Attributes("SalesManDetails").Value.Split(":")
+            If Not (Nd_billHeader.Attributes("SalesManDetails") Is Nothing OrElse Trim(Nd_billHeader.Attributes("SalesManDetails").Value) = "") Then
+                numSalesman = Nd_billHeader.Attributes("SalesManDetails").Value.Split(":")
             End If
             ErrorCheck = "49.1"
 
-            If Not (Nd_billHeaderYes.Attributes("SalesmanName") Is Nothing OrElse Trim(Nd_billHeaderYes.Attributes("SalesmanName").Value) = "") Then
-                BillReport.CellServedVal.Text = Nd_billHeaderYes.Attributes("SalesmanName").Value
-            ElseIf Not (Nd_billHeaderYes.Attributes("SalesManDetails") Is Nothing OrElse Trim(Nd_billHeaderYes.Attributes("SalesManDetails").Value) = "") Then
+            If Not (Nd_billHeader.Attributes("SalesmanName") Is Nothing OrElse Trim(Nd_billHeader.Attributes("SalesmanName").Value) = "") Then
+                BillReport.CellServedVal.Text = Nd_billHeader.Attributes("SalesmanName").Value
+            ElseIf Not (Nd_billHeader.Attributes("SalesManDetails") Is Nothing OrElse Trim(Nd_billHeader.Attributes("SalesManDetails").Value) = "") Then
                 BillReport.CellServedVal.Text = numSalesman(1).ToString
 
             End If
 
             ErrorCheck = "50"
-            If Not (Nd_billHeaderYes.Attributes("UserName") Is Nothing OrElse Trim(Nd_billHeaderYes.Attributes("UserName").Value) = "") Then
+            If Not (Nd_billHeader.Attributes("UserName") Is Nothing OrElse Trim(Nd_billHeader.Attributes("UserName").Value) = "") Then
 
-                BillReport.CellCasNameVal.Text = Nd_billHeaderYes.Attributes("UserName").Value
+                BillReport.CellCasNameVal.Text = Nd_billHeader.Attributes("UserName").Value
             End If
             ErrorCheck = "51"
-            If Not (Nd_billHeaderYes.Attributes("CustomerName") Is Nothing OrElse Trim(Nd_billHeaderYes.Attributes("CustomerName").Value) = "") Then
-                BillReport.CellNameVal.Text = Nd_billHeaderYes.Attributes("CustomerName").Value
+            If Not (Nd_billHeader.Attributes("CustomerName") Is Nothing OrElse Trim(Nd_billHeader.Attributes("CustomerName").Value) = "") Then
+                BillReport.CellNameVal.Text = Nd_billHeader.Attributes("CustomerName").Value
             End If
             ErrorCheck = "52"
-            If Not (Nd_billHeaderYes.Attributes("CustomerCode") Is Nothing OrElse Trim(Nd_billHeaderYes.Attributes("CustomerCode").Value) = "") Then
-                BillReport.CellcustIDVal.Text = Nd_billHeaderYes.Attributes("CustomerCode").Value
+            If Not (Nd_billHeader.Attributes("CustomerCode") Is Nothing OrElse Trim(Nd_billHeader.Attributes("CustomerCode").Value) = "") Then
+                BillReport.CellcustIDVal.Text = Nd_billHeader.Attributes("CustomerCode").Value
             End If
             ErrorCheck = "53"
-            If Not (Nd_billHeaderYes.Attributes("CAMobile") Is Nothing OrElse Trim(Nd_billHeaderYes.Attributes("CAMobile").Value) = "") Then
-                BillReport.CellContactVal.Text = Nd_billHeaderYes.Attributes("CAMobile").Value
+            If Not (Nd_billHeader.Attributes("CAMobile") Is Nothing OrElse Trim(Nd_billHeader.Attributes("CAMobile").Value) = "") Then
+                BillReport.CellContactVal.Text = Nd_billHeader.Attributes("CAMobile").Value
             End If
 
             ErrorCheck = "54"
             ' The total discount is DiscountAmount plus OtherDiscountAmount, each counted only
             ' when present. Example: 25.5 and 10 print as "35.50".
-            If Not (Nd_billHeaderYes.Attributes("DiscountAmount") Is Nothing OrElse Trim(Nd_billHeaderYes.Attributes("DiscountAmount").Value) = "") Then
-                ApplnDisc += CDbl(Nd_billHeaderYes.Attributes("DiscountAmount").Value)
+            If Not (Nd_billHeader.Attributes("DiscountAmount") Is Nothing OrElse Trim(Nd_billHeader.Attributes("DiscountAmount").Value) = "") Then
+                ApplnDisc += CDbl(Nd_billHeader.Attributes("DiscountAmount").Value)
             End If
             ErrorCheck = "55"
-            If Not (Nd_billHeaderYes.Attributes("OtherDiscountAmount") Is Nothing OrElse Trim(Nd_billHeaderYes.Attributes("OtherDiscountAmount").Value) = "") Then
-                ApplnDisc += CDbl(Nd_billHeaderYes.Attributes("OtherDiscountAmount").Value)
+            If Not (Nd_billHeader.Attributes("OtherDiscountAmount") Is Nothing OrElse Trim(Nd_billHeader.Attributes("OtherDiscountAmount").Value) = "") Then
+                ApplnDisc += CDbl(Nd_billHeader.Attributes("OtherDiscountAmount").Value)
             End If
             ErrorCheck = "55.1"
             BillReport.CellTotDisc.Text = String.Format("{0:F2}", ApplnDisc)
@@ -492,24 +492,24 @@ Public Class IxraVo
             ' The SGST total is shown only for tax types 1 and 2, and the UTGST total below only
             ' for type 3. Both write to CellTotalSGST, so this choice must match the captions set
             ' earlier.
-            If Not (Nd_billHeaderYes.Attributes("SGST") Is Nothing OrElse Trim(Nd_billHeaderYes.Attributes("SGST").Value) = "") Then
+            If Not (Nd_billHeader.Attributes("SGST") Is Nothing OrElse Trim(Nd_billHeader.Attributes("SGST").Value) = "") Then
                 If Taxtype = 1 Or Taxtype = 2 Then
-                BillReport.CellTotalSGST.Text = Nd_billHeaderYes.Attributes("SGST").Value
+                BillReport.CellTotalSGST.Text = Nd_billHeader.Attributes("SGST").Value
                 End If
             End If
             ErrorCheck = "UTGST"
-            If Not (Nd_billHeaderYes.Attributes("UTGST") Is Nothing OrElse Trim(Nd_billHeaderYes.Attributes("UTGST").Value) = "") Then
+            If Not (Nd_billHeader.Attributes("UTGST") Is Nothing OrElse Trim(Nd_billHeader.Attributes("UTGST").Value) = "") Then
                 If Taxtype = 3 Then
-                BillReport.CellTotalSGST.Text = Nd_billHeaderYes.Attributes("UTGST").Value
+                BillReport.CellTotalSGST.Text = Nd_billHeader.Attributes("UTGST").Value
                 End If
             End If
             ErrorCheck = "CGST "
-            If Not (Nd_billHeaderYes.Attributes("CGST") Is Nothing OrElse Trim(Nd_billHeaderYes.Attributes("CGST").Value) = "") Then
-                BillReport.cellTotCGST.Text = Nd_billHeaderYes.Attributes("CGST").Value
+            If Not (Nd_billHeader.Attributes("CGST") Is Nothing OrElse Trim(Nd_billHeader.Attributes("CGST").Value) = "") Then
+                BillReport.cellTotCGST.Text = Nd_billHeader.Attributes("CGST").Value
             End If
             ErrorCheck = "56"
-            If Not (Nd_billHeaderYes.Attributes("BillAmount") Is Nothing OrElse Trim(Nd_billHeaderYes.Attributes("BillAmount").Value) = "") Then
-                BillReport.CellTotAmt.Text = Nd_billHeaderYes.Attributes("BillAmount").Value
+            If Not (Nd_billHeader.Attributes("BillAmount") Is Nothing OrElse Trim(Nd_billHeader.Attributes("BillAmount").Value) = "") Then
+                BillReport.CellTotAmt.Text = Nd_billHeader.Attributes("BillAmount").Value
             End If
             ErrorCheck = "57"
 
@@ -618,8 +618,8 @@ Public Class IxraVo
                 ErrorCheck = "63"
             End Using
             ' BalancePaid is shown as the change due when present.
-            If Not (Nd_billHeaderYes.Attributes("BalancePaid") Is Nothing OrElse Trim(Nd_billHeaderYes.Attributes("BalancePaid").Value) = "") Then
-                BillReport.LblChangeDue.Text = Nd_billHeaderYes.Attributes("BalancePaid").Value
+            If Not (Nd_billHeader.Attributes("BalancePaid") Is Nothing OrElse Trim(Nd_billHeader.Attributes("BalancePaid").Value) = "") Then
+                BillReport.LblChangeDue.Text = Nd_billHeader.Attributes("BalancePaid").Value
             End If
 
             ErrorCheck = "64"
