@@ -147,7 +147,6 @@ Public Class IxraVo
 
             ' The same four keys select the bill header and the bill detail.
             ParamTable = New Hashtable
-            StoreCode = Print_StoreCode
             ParamTable.Add("BDate", Print_TransactionDate)
             ParamTable.Add("BSeries", Print_TransactionSeries)
             ParamTable.Add("BNumber", Print_TransactionNumber)
@@ -221,7 +220,7 @@ Public Class IxraVo
             ' numerically non-zero. CDbl raises an error for non-numeric text, which is reported
             ' under marker "11".
             If Not (Nd_billHeader.Attributes("CustomerCode") Is Nothing OrElse Trim(Nd_billHeader.Attributes("CustomerCode").Value) = "") Then
-                xmlCustCode = Nd_billHeader.Attributes("CustomerCode").Value.ToString
+                xmlCustCode = Nd_billHeader.Attributes("CustomerCode").Value
                 If xmlCustCode <> "" And CDbl(xmlCustCode) <> 0 And xmlCustCode IsNot Nothing Then
                     xmlCustomerDetailResult = Helper.GetResult4StoredProcedure("ssp_GetCustomerDetails4PrintOut", xmlCustCode)
                     If xmlCustomerDetailResult.Contains("<CustomerDetails>") Then
@@ -282,7 +281,7 @@ Public Class IxraVo
                     RowCount = 0
                 Else
                     RowCount = RowCount + 1
-                    Row4Sql.Item("SNo") = CStr(SNo) & "." & CStr(RowCount)
+                    Row4Sql.Item("SNo") = SNo & "." & RowCount
                 End If
             Next
 
@@ -374,7 +373,6 @@ Public Class IxraVo
             End If
             ErrorCheck = "41"
 
-            Dim precision4trans As String = Helper.GetPrecision4Trans
             Dim Precision4Reports As String = Helper.GetPrecision4Reports
             ErrorCheck = "42"
             ' The invoice number is the store code in brackets followed by series and number.
@@ -413,7 +411,6 @@ Public Class IxraVo
             ' leaves only the size.
             Dim CombineDesc As DataColumn = New DataColumn("CombineDesc", System.Type.GetType("System.String"))
             tds4Sql.Tables("Product").Columns.Add(CombineDesc)
-            Dim ItemCount As Integer = tds4Sql.Tables("Product").Rows.Count
             For Each Row As DataRow In tds4Sql.Tables("Product").Rows
                 Dim str As New StringBuilder
                 str.Append(Row.Item("ProductName") & vbCrLf)
@@ -453,7 +450,7 @@ Public Class IxraVo
             If Not (Nd_billHeader.Attributes("SalesmanName") Is Nothing OrElse Trim(Nd_billHeader.Attributes("SalesmanName").Value) = "") Then
                 BillReport.CellServedVal.Text = Nd_billHeader.Attributes("SalesmanName").Value
             ElseIf Not (Nd_billHeader.Attributes("SalesManDetails") Is Nothing OrElse Trim(Nd_billHeader.Attributes("SalesManDetails").Value) = "") Then
-                BillReport.CellServedVal.Text = numSalesman(1).ToString
+                BillReport.CellServedVal.Text = numSalesman(1)
 
             End If
 
@@ -556,9 +553,6 @@ Public Class IxraVo
                 If dtBillRowCount > 1 Then
                     Dim PaymentRowCount As Integer = dtBillRowCount - 1
                     ErrorCheck = "62.1"
-                    Dim TableFontName As String = "Tahoma"
-                    Dim TableFontSize As Integer = 8
-                    Dim TableFont As New Font("Tahoma", 8.25, FontStyle.Bold)
                     For i As Integer = 0 To PaymentRowCount - 1
                         ErrorCheck = "62.2"
                         Dim toAdd As DataRow = dtPayment.NewRow
@@ -572,14 +566,14 @@ Public Class IxraVo
                     For i As Integer = 0 To PaymentRowCount - 1
                         Dim rowPayment As DataRow = dtPayment.Rows(i)
                         Dim PaymentRow As New XRTableRow
-                        PaymentRow.Height = "10"
-                        PaymentRow.Width = "690"
+                        PaymentRow.Height = 10
+                        PaymentRow.Width = 690
                         Dim PaymentCell As New XRTableCell
                         PaymentCell.Text = rowPayment("PaymentMode")
                         PaymentCell.TextAlignment = TextAlignment.MiddleCenter
-                        PaymentCell.Height = "10"
-                        PaymentCell.Width = "100"
-                        PaymentCell.Left = "0"
+                        PaymentCell.Height = 10
+                        PaymentCell.Width = 100
+                        PaymentCell.Left = 0
                         PaymentCell.Font = New Font("Tahoma", 8.25)
                         PaymentCell.Borders = BorderSide.None
 
